@@ -1,0 +1,59 @@
+Imports Fact.DA
+Imports Fact.VariableRecord
+Imports Microsoft.Win32
+
+Partial Public Class Factures
+    Inherits System.Windows.Forms.Form
+
+#Region " Code généré par le Concepteur Windows Form "
+
+
+#End Region
+
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ButCloFact.Enabled = True
+
+    End Sub
+
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim Rmq As New AjjRemarques
+        Dim Rep As Integer
+
+        VariableRecord.Facture.FactDetails.Remarques = ""
+
+        Rep = MsgBox("Désirez-vous ajouter une remarque sur la facture ?", MsgBoxStyle.YesNo)
+        VariableRecord.Facture.FactDetails.Remarques = "."
+
+        ' 6 is the Yes result of MsgBox; any other answer leaves "." as the remark.
+        If Rep = 6 Then
+            VariableRecord.Facture.FactDetails.Remarques = ""
+            Rmq.ShowDialog()
+        End If
+
+        EcrireFact()
+
+    End Sub
+
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
+
+        ' Clearing first keeps repeated clicks from duplicating entries.
+        ListFacture.Items.Clear()
+        ListFacture.Visible = True
+        Dim FichierEntrer As String
+        ' An empty list file is skipped, leaving the list shown but empty.
+        If FileLen("ListeFact.tsf") <> 0 Then
+            FileOpen(1, "ListeFact.tsf", OpenMode.Input, OpenAccess.Read, OpenShare.Default, -1)
+            While EOF(1) <> True
+                ' Input stops at commas as well as line ends, so a name containing a comma becomes
+                ' two entries.
+                Input(1, FichierEntrer)
+                ListFacture.Items.Add(FichierEntrer)
+            End While
+            FileClose(1)
+        End If
+    End Sub
+
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Factures
+    Inherits System.Windows.Forms.Form
+
+End Class
