@@ -27,8 +27,8 @@ Partial Public Class Factures
         ' program. Nothing in this handler catches errors. A missing file, or one with fewer lines
         ' than the reads below expect, raises an exception before FileClose(1) runs. That leaves
         ' number 1 open, and the next selection then fails on this same call. The list items hold
-        ' the path without its extension, and ".FAC" is appended here.
-        FileOpen(1, FacturePathSel & ".FAC", OpenMode.Input, OpenAccess.Read, OpenShare.Default)
+        ' the path without its extension, and ".fac" is appended here.
+        FileOpen(1, FacturePathSel & ".fac", OpenMode.Input, OpenAccess.Read, OpenShare.Default)
         ' The order of the reads below is the file layout: 26 header lines, then 6 lines for each
         ' of the 30 invoice lines, 206 lines in all. Whatever writes .FAC files must use exactly
         ' this order. LineInput reads one text line per field, so a value that contains a line

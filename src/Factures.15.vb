@@ -64,9 +64,9 @@ Partial Public Class Factures
         ' the target name already exists.
         Kill("ListeFact.tsf")
         Rename("TMPLISTEFAC.tsf", "ListeFact.tsf")
-        ' The invoice's own file is named after its list entry plus ".FAC". It is removed after
+        ' The invoice's own file is named after its list entry plus ".fac". It is removed after
         ' the list is rewritten, so a failure here leaves the entry already gone from the list.
-        Kill(FactName & ".FAC")
+        Kill(FactName & ".fac")
         ' The list box is emptied before the reload so removed names do not stay visible. Button37
         ' is disabled until at least one entry is read back.
         ListFacture.Items.Clear()

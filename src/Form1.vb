@@ -32,6 +32,7 @@ Public Class Form1
 		souris = CurDir() ' on sauve la directory courante
 		Dim Wind1 As String
 		Wind1 = System.Environment.SystemDirectory ' on sauve la directory system ou se trouve la dll de la version non demo
+		If Wind1 = "" Then Wind1 = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) ' pas de directory system (Mono) : celle des donnees communes
 		Dim chaine2 As String
 		Dim chaine As String
 		chaine = FormatDateTime(TimeOnStart, vbShortDate)

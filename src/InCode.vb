@@ -18,6 +18,7 @@ Public Class InCode
         Dim chem_window As String
         chemin_encour = CurDir()
         chem_window = Environment.SystemDirectory
+        If chem_window = "" Then chem_window = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData)
         CodeComparaison = Generation()
         If CodeComparaison = TextCode.Text Then
             Version = "Fact1-CP"

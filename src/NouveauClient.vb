@@ -161,11 +161,11 @@ Public Class NouveauClient
         Me.Close()
     End Sub
 
-    Private Sub ButtonDernierNumero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDernierNumero.Click
+    Private Sub ButtonDernierNumero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDernierNumero.Click, Button2.Click
         Dim sDer As String
 
         ' An empty file is shown as "(vide)" instead of a number.
-        If FileLen("DernumCli.tsf") = 0 Then
+        If FileLen("DerNumCli.tsf") = 0 Then
             sDer = "(vide)"
         Else
             FileOpen(1, "DerNumCli.tsf", OpenMode.Input, OpenAccess.Read)
