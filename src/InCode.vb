@@ -20,7 +20,7 @@ Public Class InCode
         chem_window = Environment.SystemDirectory
         If chem_window = "" Then chem_window = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData)
         CodeComparaison = Generation()
-        If CodeComparaison = TextCode.Text Then
+        If CodeComparaison <> "0" And CodeComparaison = TextCode.Text Then ' "0" : login refuse par Generation
             Version = "Fact1-CP"
             MsgBox("Produit activé, vous devez redémarrez le logiciel pour activer totalement celui-ci.", MsgBoxStyle.Information)
             FileOpen(1, "Code.tsf", OpenMode.Output, OpenAccess.Write)
