@@ -2,18 +2,6 @@
 Public Class Form1Tests
     Inherits Dialogues
 
-    ''' <summary>Starts the program as its Main does, answering the start's dialogs, then Suite.</summary>
-    Protected Function Demarrer(ByVal ParamArray Suite() As Action(Of Form)) As Form1
-        Dim F As New Form1
-        Dim Reponses As New List(Of Action(Of Form)) From {
-            Dlg(Of Splash)(Sub(S) Assert.That(S.LabelTitre.Text, [Is].EqualTo(F.Text))),
-            Msg("Vous avez mis en route le logiciel pour la première fois le ")}
-        If Not File.Exists(Marqueur) Then Reponses.Add(Dlg(Of Condi)(Sub(C) C.ButtonFermer.PerformClick()))
-        Reponses.AddRange(Suite)
-        Repondre(AddressOf F.Show, Reponses.ToArray())
-        Return F
-    End Function
-
     <Test> Public Sub Demarrage_EcritPuisLitLeMarqueur_CreeLesFichiers_OuvreLesCoordonnees()
         Dim F = Demarrer(Msg("VOUS DEVEZ EN PREMIER LIEU INTRODUIRE VOS DONNEES"))
         Assert.That(F.PanelCoord.Visible And Not F.ButtonFacture.Enabled And Not F.ButtonClients.Enabled)
