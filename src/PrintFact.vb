@@ -668,6 +668,8 @@ Public Class PrintFact
         ' The counter is a Byte, so the upper bound is converted to Byte too. Counts from 1 to 255
         ' work, and a count above 255 throws an overflow outside the Try blocks. Each iteration
         ' sends a separate one-page job through PrintDocument1.Print.
+        ' l'apercu (sous Mono) laisse son propre controleur au document : on imprime avec le standard
+        PrintDocument1.PrintController = New StandardPrintController
         For IndexImpression As Byte = 1 To Variables.NbreDeCopie
             Try
                 ' PrintGraphic is attached here at print time rather than through Handles. Every

@@ -13,14 +13,17 @@ pids=()
 trap 'kill "${pids[@]}" 2>/dev/null || true' EXIT
 
 if [ -z "$DISPLAY" ]; then
-    export DISPLAY=:57
+    n=57
+    while [ -e /tmp/.X$n-lock ]; do n=$((n + 1)); done
+    export DISPLAY=:$n
     Xvfb "$DISPLAY" -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 &
     pids+=($!)
     for _ in $(seq 50); do xdpyinfo >/dev/null 2>&1 && break; sleep 0.1; done
 fi
-if ! pgrep -x openbox >/dev/null; then
+if ! xprop -root _NET_SUPPORTING_WM_CHECK 2>/dev/null | grep -q "window id"; then
     openbox >/dev/null 2>&1 &
     pids+=($!)
+    for _ in $(seq 50); do xprop -root _NET_SUPPORTING_WM_CHECK 2>/dev/null | grep -q "window id" && break; sleep 0.1; done
 fi
 
 export FONTCONFIG_FILE="$here/fonts.conf"

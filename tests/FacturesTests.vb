@@ -54,4 +54,74 @@ Public Class FacturesTests
         Assert.That(File.ReadAllLines("ListeFact.tsf"), [Is].EqualTo({"F2026-001"}))
         Assert.That(File.ReadAllText("DerNumFac.tsf"), [Is].EqualTo("F2026-001"))
     End Sub
+
+    <Test> Public Sub FactureExistante_AfficherModifierUneLigneSauverPuisSupprimer()
+        EcrireCoord()
+        EcrireFacture("F2026-001")
+        Dim F = Demarrer()
+        Repondre(AddressOf F.ButtonFacture.PerformClick,
+                 Dlg(Of Factures)(Sub(X)
+                                      X.TabControl1.SelectedTab = X.TabPage2
+                                      X.Button37.PerformClick()
+                                      X.ListFacture.SelectedIndex = 0
+                                      Assert.That(X.LabelNumF.Text & " " & X.TRef1.Text & " " & X.Tdes1.Text & " " & X.TQ1.Text, [Is].EqualTo("F2026-001 P01 Pains 4"))
+                                      Cliquer(X.TDate1)
+                                      Assert.That(X.TT1.Text, [Is].EqualTo(FormatCurrency(75, 2)))
+                                      X.ButtonModifier.PerformClick()
+                                      Dim Fac = File.ReadAllLines("F2026-001.fac").Select(Function(L) L.Trim()).ToArray()
+                                      Assert.That(Fac.Skip(26).Take(6), [Is].EqualTo({"15-12-26", "Pains", "12,5", "6", "P01", "75"}))
+                                      Assert.That({Fac(5), Fac(9), Fac(12), Fac(14), Fac(17)}, [Is].EqualTo({"67,5", "81,675", "81,675", "10", "VIREMENT BANCAIRE"}))
+                                      Assert.That(File.ReadAllLines("ListeFact.tsf"), [Is].EqualTo({"F2026-001"}))
+                                      Actif(X)
+                                      X.ButtonSupprimer.PerformClick()
+                                      Assert.That(X.ListFacture.Items, [Is].Empty)
+                                      X.Button5.PerformClick()
+                                  End Sub),
+                 Dlg(Of ModifFact)(Sub(L)
+                                       Assert.That(L.TextPU.Text & " x " & L.TextQ.Text, [Is].EqualTo("12,5 x 4"))
+                                       L.TextQ.Text = "6"
+                                       L.ButtonValider.PerformClick()
+                                   End Sub),
+                 Dlg(Of ModuleDeFacturation)(Sub(M) M.Button2.PerformClick()), Dlg(Of DerEtaFact)(Sub(D) D.Button1.PerformClick()),
+                 Msg("Facture n° : F2026-001 sauvée."), Dlg(Of PrintFact)(Sub(P) P.Button1.PerformClick()),
+                 Msg("vous allez supprimer cette facture définitivement", DialogResult.Yes), Msg("Facture effacée."))
+        Assert.That(File.Exists("F2026-001.fac"), [Is].False)
+        Assert.That(File.ReadAllLines("ListeFact.tsf"), [Is].Empty)
+    End Sub
+
+    <Test> Public Sub Impression_ApercuChoixImprimanteEtDeuxCopiesEnPDF()
+        EcrireCoord()
+        EcrireFacture("F2026-002")
+        Dim Dossier = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim Avant = If(Directory.Exists(Dossier), Directory.GetFiles(Dossier, "*.pdf"), {})
+        Dim F = Demarrer()
+        Repondre(AddressOf F.ButtonFacture.PerformClick,
+                 Dlg(Of Factures)(Sub(X)
+                                      X.TabControl1.SelectedTab = X.TabPage2
+                                      X.Button37.PerformClick()
+                                      X.ListFacture.SelectedIndex = 0
+                                      X.ButtonPrint.PerformClick()
+                                  End Sub),
+                 Dlg(Of PrintFact)(Sub(P)
+                                       P.Button3.PerformClick()
+                                       Assert.That(P.PrintPreviewDialog1.Visible)
+                                       For Attente = 1 To 50 ' the preview draws its page
+                                           Application.DoEvents()
+                                           Threading.Thread.Sleep(20)
+                                       Next
+                                       P.PrintPreviewDialog1.Close()
+                                       Actif(P)
+                                       P.Button4.PerformClick()
+                                       Actif(P)
+                                       P.TextCopie.Text = "2"
+                                       P.Button2.PerformClick()
+                                   End Sub),
+                 Dlg(Of Form)(Sub(D) D.DialogResult = DialogResult.Cancel))
+        Dim Fin = Now.AddSeconds(60), Nouveaux As String() = {}
+        Do Until Nouveaux.Length = 2 OrElse Now > Fin
+            Threading.Thread.Sleep(200)
+            If Directory.Exists(Dossier) Then Nouveaux = Directory.GetFiles(Dossier, "*.pdf").Except(Avant).ToArray()
+        Loop
+        Assert.That(Nouveaux.Length, [Is].EqualTo(2))
+    End Sub
 End Class
