@@ -124,4 +124,82 @@ Public Class FacturesTests
         Loop
         Assert.That(Nouveaux.Length, [Is].EqualTo(2))
     End Sub
+
+    <Test> Public Sub EnTete_Refus_NumeroManquantRejeteOuExistant_ClientManquant()
+        EcrireCoord()
+        EcrireFacture("F2026-001")
+        Dim F = Demarrer()
+        Repondre(AddressOf F.ButtonFacture.PerformClick,
+                 Dlg(Of Factures)(Sub(X)
+                                      X.ButtonLancer.PerformClick()
+                                      For Each Numero In {"a/b", "F2026-001"}
+                                          Cliquer(X.LabelNumFact)
+                                          Assert.That(X.LabelNumFact.Text, [Is].Empty)
+                                      Next
+                                      Cliquer(X.LabelNumFact)
+                                      X.ButtonLancer.PerformClick()
+                                      Assert.That(X.PanelFact.Visible, [Is].False)
+                                      X.Close()
+                                  End Sub),
+                 Msg("Le numéro de facture est manquant."), Saisie("a/b"), Msg("Ce numéro a été rejeté par le système de fichier"),
+                 Saisie("F2026-001"), Msg("Ce numéro de facture existe déjà."), Saisie("F2026-002"), Msg("La dénomination du client est manquante."))
+    End Sub
+
+    <Test> Public Sub EditeurDeLigne_RefuseUnNonNombre_AnnulerGardeLaLigne_QuantiteVideLEfface()
+        EcrireCoord()
+        Dim F = Demarrer()
+        Repondre(AddressOf F.ButtonFacture.PerformClick,
+                 Dlg(Of Factures)(Sub(X)
+                                      Cliquer(X.TxtDate1)
+                                      Assert.That(X.TxtT1.Text & " " & X.TxtQ1.Text, [Is].EqualTo(FormatCurrency(7.5, 2) & " 3"))
+                                      Cliquer(X.TxtDate1)
+                                      Assert.That(X.TxtT1.Text & " " & X.TxtDes1.Text, [Is].EqualTo(FormatCurrency(7.5, 2) & " Café"))
+                                      Cliquer(X.TxtDate1)
+                                      Assert.That(X.TxtT1.Text & X.TxtDes1.Text & X.TxtRef1.Text & X.TxtDate1.Text, [Is].Empty)
+                                      X.Close()
+                                  End Sub),
+                 Dlg(Of LigneFact)(Sub(L)
+                                       L.TextDes.Text = "Café"
+                                       L.TextPU.Text = "2,5"
+                                       L.TextQ.Text = "trois"
+                                       L.ButtonValider.PerformClick()
+                                       Assert.That(L.Visible)
+                                       L.TextQ.Text = "3"
+                                       L.ButtonValider.PerformClick()
+                                   End Sub), Msg("ce champs de donnée ne peut contenir que des chiffres."),
+                 Dlg(Of LigneFact)(Sub(L)
+                                       L.TextDes.Text = "Thé"
+                                       L.TextQ.Text = "9"
+                                       L.ButtonAnnuler.PerformClick()
+                                   End Sub),
+                 Dlg(Of LigneFact)(Sub(L)
+                                       L.TextQ.Text = ""
+                                       L.ButtonValider.PerformClick()
+                                   End Sub))
+    End Sub
+
+    <Test> Public Sub ModuleDeFacturation_Refus_PourcentageAcompteAvoirEtLeurTotal()
+        TVA = 21
+        TotalHTVA = 100
+        TotalTVA = 21
+        TotalTVAC = 121
+        Modifier = False
+        Dim M As New ModuleDeFacturation
+        Repondre(AddressOf M.ShowDialog,
+                 Dlg(Of ModuleDeFacturation)(Sub(X)
+                                                 For Each Essai In {"150|0|0", "-5|0|0", "0|200|0", "0|-1|0", "0|abc|0", "0|100|130", "0|0|-1", "0|100|30", "50|100|0"}
+                                                     X.TextBoxPourcentage.Text = Essai.Split("|"c)(0)
+                                                     X.TextBoxAccompte.Text = Essai.Split("|"c)(1)
+                                                     X.TextBoxAvoir.Text = Essai.Split("|"c)(2)
+                                                     X.Button2.PerformClick()
+                                                 Next
+                                                 X.Button3.PerformClick()
+                                             End Sub),
+                 Msg("Le pourcentage est invalide."), Msg("Le pourcentage est invalide."),
+                 Msg("L'acompte ne peut pas dépasser le montant de la facture."), Msg("L'acompte est invalide."), Msg("L'acompte est invalide."),
+                 Msg("L'avoir ne peut pas dépasser le montant de la facture."), Msg("Avoir invalide."),
+                 Msg("Le total de l'avoir et de l'accompte ne peut pas dépasser le montant de la facture."),
+                 Msg("Le total de l'avoir et de l'accompte ne peut pas dépasser le montant de la facture."))
+        Assert.That(Directory.GetFiles(".", "*.fac"), [Is].Empty)
+    End Sub
 End Class

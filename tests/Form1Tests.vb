@@ -98,7 +98,8 @@ Public Class Form1Tests
     End Sub
 
     <Test> Public Sub AideLiensConditionsQuitter()
-        Dim F = Demarrer(Msg("VOUS DEVEZ EN PREMIER LIEU"))
+        EcrireCoord()
+        Dim F = Demarrer()
         File.Copy(Path.Combine(TestContext.CurrentContext.TestDirectory, "aide.htm"), "aide.htm")
         Dim A As New AProposDe
         A.Show()
@@ -107,6 +108,16 @@ Public Class Form1Tests
         Assert.That(Ouverts(0), Does.EndWith("/aide.htm"))
         Assert.That(Ouverts.Skip(1), [Is].EqualTo({"mailto:info@obtalia.example?subject=En provenance de FactBE1",
             "https://www.yaskifo.com/order.asp?ID=YOUR_PRODUCT_ID", "http://www.obtalia.example/pfbe1.htm", "http://www.obtalia.example"}))
+        A.Close()
+        Repondre(AddressOf F.ButtonFacture.PerformClick,
+                 Dlg(Of Factures)(Sub(X)
+                                      Dim Aides = Ouvrir(AddressOf X.Button6.PerformClick, Sub()
+                                                                                             X.TabControl1.SelectedTab = X.TabPage2
+                                                                                             X.ButtonAide.PerformClick()
+                                                                                         End Sub)
+                                      Assert.That(Aides.Length = 2 AndAlso Aides.All(Function(O) O.EndsWith("/aide.htm")))
+                                      X.Close()
+                                  End Sub))
         File.Delete("aide.htm")
         Repondre(AddressOf F.ButtonAide.PerformClick, Msg("Fichier d'aide introuvable."))
 
