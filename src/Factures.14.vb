@@ -30,7 +30,7 @@ Partial Public Class Factures
         ' the path without its extension, and ".fac" is appended here.
         FileOpen(1, FacturePathSel & ".fac", OpenMode.Input, OpenAccess.Read, OpenShare.Default)
         ' The order of the reads below is the file layout: 26 header lines, then 6 lines for each
-        ' of the 30 invoice lines, 206 lines in all. Whatever writes .FAC files must use exactly
+        ' of the 30 invoice lines, 206 lines in all. Whatever writes .fac files must use exactly
         ' this order. LineInput reads one text line per field, so a value that contains a line
         ' break shifts every later field by one. Values go straight into Facture as they are read.
         ' An exception partway through therefore leaves the earlier fields from this file and the
