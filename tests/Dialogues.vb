@@ -6,7 +6,6 @@ Imports System.Reflection
 ''' </summary>
 Public MustInherit Class Dialogues
 
-
     Private Shared Dossier As String
     Private Attente As Queue(Of Action(Of Form))
     Private Traites As List(Of Form)
