@@ -26,9 +26,8 @@ Partial Public Class Factures
 		If FileLen("ListeFact.tsf") Then
 			FileOpen(1, "ListeFact.tsf", OpenMode.Input, OpenAccess.Read)
 			Do While (Not EOF(1))
-				' Each Input call reads one delimited field, so each field becomes one entry in
-				' the list.
-				Input(1, TexteTemp)
+				' Each line, commas included, becomes one entry in the list.
+				TexteTemp = LineInput(1)
 				ListFacture.Items.Add(TexteTemp)
 			Loop 
 			FileClose(1)
@@ -105,7 +104,7 @@ Partial Public Class Factures
 				Button4.Visible = True
 				FileOpen(1, "DenomCli.tsf", OpenMode.Input, OpenAccess.Read)
 				Do While (Not EOF(1))
-					Input(1, DenomTemp)
+					DenomTemp = LineInput(1)
 					ListBoxClient.Items.Add(DenomTemp)
 				Loop 
 				FileClose(1)
@@ -136,22 +135,21 @@ Partial Public Class Factures
         ' Each client lives in a file named after its denomination with a .tsn extension, and
         ' these reads must follow the order the fields are written in that file.
         FileOpen(1, NumPageTmp & ".tsn", OpenMode.Input, OpenAccess.Read)
-        ' Input reads one delimited field per call, so each field must be a separate entry in the
-        ' record file.
-        Input(1, ClientFacture.Denomination)
-        Input(1, ClientFacture.Nom)
-        Input(1, ClientFacture.TVA)
-        Input(1, ClientFacture.Rue)
-        Input(1, ClientFacture.Ville)
-        Input(1, ClientFacture.Pays)
-        Input(1, ClientFacture.Tel)
-        Input(1, ClientFacture.Fax)
-        Input(1, ClientFacture.Mail)
-        Input(1, ClientFacture.Internet)
-        Input(1, ClientFacture.Remarques)
+        ' LineInput reads one whole line per field, commas included, as PrintLine wrote them.
+        ClientFacture.Denomination = LineInput(1)
+        ClientFacture.Nom = LineInput(1)
+        ClientFacture.TVA = LineInput(1)
+        ClientFacture.Rue = LineInput(1)
+        ClientFacture.Ville = LineInput(1)
+        ClientFacture.Pays = LineInput(1)
+        ClientFacture.Tel = LineInput(1)
+        ClientFacture.Fax = LineInput(1)
+        ClientFacture.Mail = LineInput(1)
+        ClientFacture.Internet = LineInput(1)
+        ClientFacture.Remarques = LineInput(1)
         ' NumCli is the last field read, so a record with fewer fields fails here rather than on
         ' the earlier labels.
-        Input(1, ClientFacture.NumCli)
+        ClientFacture.NumCli = LineInput(1)
         FileClose(1)
 
         LabelClient.Text = ClientFacture.Denomination
@@ -274,9 +272,8 @@ Partial Public Class Factures
         TVA = InputBox("Taux de tva, ne pas indiquer le symbole %. Si vous entrez une valeure décimale vous devez utiliser la virgule comme séparateur d'unité :")
         If Err.Number Then
             MsgBox("Valeure invalide.", MsgBoxStyle.Critical)
-            ' On invalid input TVA falls back to 21, but the label keeps whatever rate it showed
-            ' before.
-            TVA = 21
+            ' On invalid input TVA goes back to the rate the label still shows.
+            TVA = LabelTVAVal.Text
         Else
             LabelTVAVal.Text = TVA
         End If

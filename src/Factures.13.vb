@@ -46,9 +46,8 @@ Partial Public Class Factures
         If FileLen("ListeFact.tsf") <> 0 Then
             FileOpen(1, "ListeFact.tsf", OpenMode.Input, OpenAccess.Read, OpenShare.Default, -1)
             While EOF(1) <> True
-                ' Input stops at commas as well as line ends, so a name containing a comma becomes
-                ' two entries.
-                Input(1, FichierEntrer)
+                ' One line, commas included, is one entry.
+                FichierEntrer = LineInput(1)
                 ListFacture.Items.Add(FichierEntrer)
             End While
             FileClose(1)

@@ -7,11 +7,10 @@ Partial Public Class Factures
     ''' are overwritten, so nothing from the previously shown invoice remains in them.
     ''' </summary>
     Private Sub ListFacture_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListFacture.SelectedIndexChanged
-        ' These buttons are enabled before the empty-selection check. They therefore stay enabled
-        ' even when the handler leaves at that check without loading anything.
-        ButtonPrint.Enabled = True
-        ButtonSupprimer.Enabled = True
-        ButtonModifier.Enabled = True
+        ' These buttons are enabled only while an invoice is selected.
+        ButtonPrint.Enabled = ListFacture.SelectedIndex >= 0
+        ButtonSupprimer.Enabled = ListFacture.SelectedIndex >= 0
+        ButtonModifier.Enabled = ListFacture.SelectedIndex >= 0
         Dim FacturePathSel As String
         ' SelectedItem is an Object and is converted to String here. With no item selected it is
         ' Nothing, and VB string comparison treats Nothing as equal to "". The check below
@@ -348,472 +347,469 @@ Partial Public Class Factures
         ' regional settings.
         TPu1.Text = FormatCurrency(Facture.FactContenu.Ligne1.PU, 2, , , )
 
-        ' Val reads only leading digits, always with '.' as the decimal point whatever the
-        ' regional settings. It returns 0 as soon as the first character is anything else, such as
-        ' a currency symbol. The result therefore depends on the layout FormatCurrency produced:
-        ' "12,50 €" gives 12 and keeps the text, while "0,50 €" gives 0 and blanks a non-zero
-        ' price. Every PU, Q and T field below uses this same test.
-        If Val(TPu1.Text) = 0 Then
+        ' A zero price is blanked. The stored number is tested, not the formatted text, so a
+        ' currency symbol or a decimal comma changes nothing. Every PU, Q and T field below uses
+        ' this same test.
+        If Facture.FactContenu.Ligne1.PU = 0 Then
             TPu1.Text = ""
         End If
 
 
         TPu2.Text = FormatCurrency(Facture.FactContenu.Ligne2.PU, 2, , , )
-        If Val(TPu2.Text) = 0 Then
+        If Facture.FactContenu.Ligne2.PU = 0 Then
             TPu2.Text = ""
         End If
 
         TPu3.Text = FormatCurrency(Facture.FactContenu.Ligne3.PU, 2, , , )
-        If Val(TPu3.Text) = 0 Then
+        If Facture.FactContenu.Ligne3.PU = 0 Then
             TPu3.Text = ""
         End If
 
         TPu4.Text = FormatCurrency(Facture.FactContenu.Ligne4.PU, 2, , , )
-        If Val(TPu4.Text) = 0 Then
+        If Facture.FactContenu.Ligne4.PU = 0 Then
             TPu4.Text = ""
         End If
 
         TPu5.Text = FormatCurrency(Facture.FactContenu.Ligne5.PU, 2, , , )
-        If Val(TPu5.Text) = 0 Then
+        If Facture.FactContenu.Ligne5.PU = 0 Then
             TPu5.Text = ""
         End If
 
         TPu6.Text = FormatCurrency(Facture.FactContenu.Ligne6.PU, 2, , , )
-        If Val(TPu6.Text) = 0 Then
+        If Facture.FactContenu.Ligne6.PU = 0 Then
             TPu6.Text = ""
         End If
 
         TPu7.Text = FormatCurrency(Facture.FactContenu.Ligne7.PU, 2, , , )
-        If Val(TPu7.Text) = 0 Then
+        If Facture.FactContenu.Ligne7.PU = 0 Then
             TPu7.Text = ""
         End If
 
         TPu8.Text = FormatCurrency(Facture.FactContenu.Ligne8.PU, 2, , , )
-        If Val(TPu8.Text) = 0 Then
+        If Facture.FactContenu.Ligne8.PU = 0 Then
             TPu8.Text = ""
         End If
 
         TPu9.Text = FormatCurrency(Facture.FactContenu.Ligne9.PU, 2, , , )
-        If Val(TPu9.Text) = 0 Then
+        If Facture.FactContenu.Ligne9.PU = 0 Then
             TPu9.Text = ""
         End If
 
         TPu10.Text = FormatCurrency(Facture.FactContenu.Ligne10.PU, 2, , , )
-        If Val(TPu10.Text) = 0 Then
+        If Facture.FactContenu.Ligne10.PU = 0 Then
             TPu10.Text = ""
         End If
 
         TPu11.Text = FormatCurrency(Facture.FactContenu.Ligne11.PU, 2, , , )
-        If Val(TPu11.Text) = 0 Then
+        If Facture.FactContenu.Ligne11.PU = 0 Then
             TPu11.Text = ""
         End If
 
         TPu12.Text = FormatCurrency(Facture.FactContenu.Ligne12.PU, 2, , , )
-        If Val(TPu12.Text) = 0 Then
+        If Facture.FactContenu.Ligne12.PU = 0 Then
             TPu12.Text = ""
         End If
 
         TPu13.Text = FormatCurrency(Facture.FactContenu.Ligne13.PU, 2, , , )
-        If Val(TPu13.Text) = 0 Then
+        If Facture.FactContenu.Ligne13.PU = 0 Then
             TPu13.Text = ""
         End If
 
         TPu14.Text = FormatCurrency(Facture.FactContenu.Ligne14.PU, 2, , , )
-        If Val(TPu14.Text) = 0 Then
+        If Facture.FactContenu.Ligne14.PU = 0 Then
             TPu14.Text = ""
         End If
 
         TPu15.Text = FormatCurrency(Facture.FactContenu.Ligne15.PU, 2, , , )
-        If Val(TPu15.Text) = 0 Then
+        If Facture.FactContenu.Ligne15.PU = 0 Then
             TPu15.Text = ""
         End If
 
         TPu16.Text = FormatCurrency(Facture.FactContenu.Ligne16.PU, 2, , , )
-        If Val(TPu16.Text) = 0 Then
+        If Facture.FactContenu.Ligne16.PU = 0 Then
             TPu16.Text = ""
         End If
 
         TPu17.Text = FormatCurrency(Facture.FactContenu.Ligne17.PU, 2, , , )
-        If Val(TPu17.Text) = 0 Then
+        If Facture.FactContenu.Ligne17.PU = 0 Then
             TPu17.Text = ""
         End If
 
         TPu18.Text = FormatCurrency(Facture.FactContenu.Ligne18.PU, 2, , , )
-        If Val(TPu18.Text) = 0 Then
+        If Facture.FactContenu.Ligne18.PU = 0 Then
             TPu18.Text = ""
         End If
 
         TPu19.Text = FormatCurrency(Facture.FactContenu.Ligne19.PU, 2, , , )
-        If Val(TPu19.Text) = 0 Then
+        If Facture.FactContenu.Ligne19.PU = 0 Then
             TPu19.Text = ""
         End If
 
         TPu20.Text = FormatCurrency(Facture.FactContenu.Ligne20.PU, 2, , , )
-        If Val(TPu20.Text) = 0 Then
+        If Facture.FactContenu.Ligne20.PU = 0 Then
             TPu20.Text = ""
         End If
 
         TPu21.Text = FormatCurrency(Facture.FactContenu.Ligne21.PU, 2, , , )
-        If Val(TPu21.Text) = 0 Then
+        If Facture.FactContenu.Ligne21.PU = 0 Then
             TPu21.Text = ""
         End If
 
         TPu22.Text = FormatCurrency(Facture.FactContenu.Ligne22.PU, 2, , , )
-        If Val(TPu22.Text) = 0 Then
+        If Facture.FactContenu.Ligne22.PU = 0 Then
             TPu22.Text = ""
         End If
 
         TPu23.Text = FormatCurrency(Facture.FactContenu.Ligne23.PU, 2, , , )
-        If Val(TPu23.Text) = 0 Then
+        If Facture.FactContenu.Ligne23.PU = 0 Then
             TPu23.Text = ""
         End If
 
         TPu24.Text = FormatCurrency(Facture.FactContenu.Ligne24.PU, 2, , , )
-        If Val(TPu24.Text) = 0 Then
+        If Facture.FactContenu.Ligne24.PU = 0 Then
             TPu24.Text = ""
         End If
 
         TPu25.Text = FormatCurrency(Facture.FactContenu.Ligne25.PU, 2, , , )
-        If Val(TPu25.Text) = 0 Then
+        If Facture.FactContenu.Ligne25.PU = 0 Then
             TPu25.Text = ""
         End If
 
         TPu26.Text = FormatCurrency(Facture.FactContenu.Ligne26.PU, 2, , , )
-        If Val(TPu26.Text) = 0 Then
+        If Facture.FactContenu.Ligne26.PU = 0 Then
             TPu26.Text = ""
         End If
 
         TPu27.Text = FormatCurrency(Facture.FactContenu.Ligne27.PU, 2, , , )
-        If Val(TPu27.Text) = 0 Then
+        If Facture.FactContenu.Ligne27.PU = 0 Then
             TPu27.Text = ""
         End If
 
         TPu28.Text = FormatCurrency(Facture.FactContenu.Ligne28.PU, 2, , , )
-        If Val(TPu28.Text) = 0 Then
+        If Facture.FactContenu.Ligne28.PU = 0 Then
             TPu28.Text = ""
         End If
 
         TPu29.Text = FormatCurrency(Facture.FactContenu.Ligne29.PU, 2, , , )
-        If Val(TPu29.Text) = 0 Then
+        If Facture.FactContenu.Ligne29.PU = 0 Then
             TPu29.Text = ""
         End If
 
         TPu30.Text = FormatCurrency(Facture.FactContenu.Ligne30.PU, 2, , , )
-        If Val(TPu30.Text) = 0 Then
+        If Facture.FactContenu.Ligne30.PU = 0 Then
             TPu30.Text = ""
         End If
 
-        ' Quantities are shown as read, without number formatting. Val blanks any text whose
-        ' leading number is 0. "", "0", "abc" and "0,5" all give 0 and are blanked, because Val
-        ' stops at the comma. "2,5" gives 2 and shows as typed, and "-3" stays.
+        ' Quantities are shown as read, without number formatting. Only a zero quantity is
+        ' blanked: "0,5", "2,5" and "-3" stay.
         TQ1.Text = Facture.FactContenu.Ligne1.Q
-        If Val(TQ1.Text) = 0 Then
+        If Facture.FactContenu.Ligne1.Q = 0 Then
             TQ1.Text = ""
         End If
 
         TQ2.Text = Facture.FactContenu.Ligne2.Q
-        If Val(TQ2.Text) = 0 Then
+        If Facture.FactContenu.Ligne2.Q = 0 Then
             TQ2.Text = ""
         End If
 
         TQ3.Text = Facture.FactContenu.Ligne3.Q
-        If Val(TQ3.Text) = 0 Then
+        If Facture.FactContenu.Ligne3.Q = 0 Then
             TQ3.Text = ""
         End If
 
 
         TQ4.Text = Facture.FactContenu.Ligne4.Q
-        If Val(TQ4.Text) = 0 Then
+        If Facture.FactContenu.Ligne4.Q = 0 Then
             TQ4.Text = ""
         End If
 
 
         TQ5.Text = Facture.FactContenu.Ligne5.Q
-        If Val(TQ5.Text) = 0 Then
+        If Facture.FactContenu.Ligne5.Q = 0 Then
             TQ5.Text = ""
         End If
 
 
         TQ6.Text = Facture.FactContenu.Ligne6.Q
-        If Val(TQ6.Text) = 0 Then
+        If Facture.FactContenu.Ligne6.Q = 0 Then
             TQ6.Text = ""
         End If
 
 
         TQ7.Text = Facture.FactContenu.Ligne7.Q
-        If Val(TQ7.Text) = 0 Then
+        If Facture.FactContenu.Ligne7.Q = 0 Then
             TQ7.Text = ""
         End If
 
 
         TQ8.Text = Facture.FactContenu.Ligne8.Q
-        If Val(TQ8.Text) = 0 Then
+        If Facture.FactContenu.Ligne8.Q = 0 Then
             TQ8.Text = ""
         End If
 
         TQ9.Text = Facture.FactContenu.Ligne9.Q
-        If Val(TQ9.Text) = 0 Then
+        If Facture.FactContenu.Ligne9.Q = 0 Then
             TQ9.Text = ""
         End If
 
         TQ10.Text = Facture.FactContenu.Ligne10.Q
-        If Val(TQ10.Text) = 0 Then
+        If Facture.FactContenu.Ligne10.Q = 0 Then
             TQ10.Text = ""
         End If
 
         TQ11.Text = Facture.FactContenu.Ligne11.Q
-        If Val(TQ11.Text) = 0 Then
+        If Facture.FactContenu.Ligne11.Q = 0 Then
             TQ11.Text = ""
         End If
 
         TQ12.Text = Facture.FactContenu.Ligne12.Q
-        If Val(TQ12.Text) = 0 Then
+        If Facture.FactContenu.Ligne12.Q = 0 Then
             TQ12.Text = ""
         End If
 
 
         TQ13.Text = Facture.FactContenu.Ligne13.Q
-        If Val(TQ13.Text) = 0 Then
+        If Facture.FactContenu.Ligne13.Q = 0 Then
             TQ13.Text = ""
         End If
 
         TQ14.Text = Facture.FactContenu.Ligne14.Q
-        If Val(TQ14.Text) = 0 Then
+        If Facture.FactContenu.Ligne14.Q = 0 Then
             TQ14.Text = ""
         End If
 
 
         TQ15.Text = Facture.FactContenu.Ligne15.Q
-        If Val(TQ15.Text) = 0 Then
+        If Facture.FactContenu.Ligne15.Q = 0 Then
             TQ15.Text = ""
         End If
 
         TQ16.Text = Facture.FactContenu.Ligne16.Q
-        If Val(TQ16.Text) = 0 Then
+        If Facture.FactContenu.Ligne16.Q = 0 Then
             TQ16.Text = ""
         End If
 
         TQ17.Text = Facture.FactContenu.Ligne17.Q
-        If Val(TQ17.Text) = 0 Then
+        If Facture.FactContenu.Ligne17.Q = 0 Then
             TQ17.Text = ""
         End If
 
         TQ18.Text = Facture.FactContenu.Ligne18.Q
-        If Val(TQ18.Text) = 0 Then
+        If Facture.FactContenu.Ligne18.Q = 0 Then
             TQ18.Text = ""
         End If
 
         TQ19.Text = Facture.FactContenu.Ligne19.Q
-        If Val(TQ19.Text) = 0 Then
+        If Facture.FactContenu.Ligne19.Q = 0 Then
             TQ19.Text = ""
         End If
 
 
         TQ20.Text = Facture.FactContenu.Ligne20.Q
-        If Val(TQ20.Text) = 0 Then
+        If Facture.FactContenu.Ligne20.Q = 0 Then
             TQ20.Text = ""
         End If
 
         TQ21.Text = Facture.FactContenu.Ligne21.Q
-        If Val(TQ21.Text) = 0 Then
+        If Facture.FactContenu.Ligne21.Q = 0 Then
             TQ21.Text = ""
         End If
 
         TQ22.Text = Facture.FactContenu.Ligne22.Q
-        If Val(TQ22.Text) = 0 Then
+        If Facture.FactContenu.Ligne22.Q = 0 Then
             TQ22.Text = ""
         End If
 
         TQ23.Text = Facture.FactContenu.Ligne23.Q
-        If Val(TQ23.Text) = 0 Then
+        If Facture.FactContenu.Ligne23.Q = 0 Then
             TQ23.Text = ""
         End If
 
         TQ24.Text = Facture.FactContenu.Ligne24.Q
-        If Val(TQ24.Text) = 0 Then
+        If Facture.FactContenu.Ligne24.Q = 0 Then
             TQ24.Text = ""
         End If
 
         TQ25.Text = Facture.FactContenu.Ligne25.Q
-        If Val(TQ25.Text) = 0 Then
+        If Facture.FactContenu.Ligne25.Q = 0 Then
             TQ25.Text = ""
         End If
 
         TQ26.Text = Facture.FactContenu.Ligne26.Q
-        If Val(TQ26.Text) = 0 Then
+        If Facture.FactContenu.Ligne26.Q = 0 Then
             TQ26.Text = ""
         End If
 
         TQ27.Text = Facture.FactContenu.Ligne27.Q
-        If Val(TQ27.Text) = 0 Then
+        If Facture.FactContenu.Ligne27.Q = 0 Then
             TQ27.Text = ""
         End If
 
         TQ28.Text = Facture.FactContenu.Ligne28.Q
-        If Val(TQ28.Text) = 0 Then
+        If Facture.FactContenu.Ligne28.Q = 0 Then
             TQ28.Text = ""
         End If
 
         TQ29.Text = Facture.FactContenu.Ligne29.Q
-        If Val(TQ29.Text) = 0 Then
+        If Facture.FactContenu.Ligne29.Q = 0 Then
             TQ29.Text = ""
         End If
 
         TQ30.Text = Facture.FactContenu.Ligne30.Q
-        If Val(TQ30.Text) = 0 Then
+        If Facture.FactContenu.Ligne30.Q = 0 Then
             TQ30.Text = ""
         End If
 
         ' This matches the PU formatting without the trailing empty arguments. The result is the
         ' same, since those optional parameters are left at their defaults either way.
         TT1.Text = FormatCurrency(Facture.FactContenu.Ligne1.T, 2)
-        If Val(TT1.Text) = 0 Then
+        If Facture.FactContenu.Ligne1.T = 0 Then
             TT1.Text = ""
         End If
 
         TT2.Text = FormatCurrency(Facture.FactContenu.Ligne2.T, 2)
-        If Val(TT2.Text) = 0 Then
+        If Facture.FactContenu.Ligne2.T = 0 Then
             TT2.Text = ""
         End If
 
         TT3.Text = FormatCurrency(Facture.FactContenu.Ligne3.T, 2)
-        If Val(TT3.Text) = 0 Then
+        If Facture.FactContenu.Ligne3.T = 0 Then
             TT3.Text = ""
         End If
 
         TT4.Text = FormatCurrency(Facture.FactContenu.Ligne4.T, 2)
-        If Val(TT4.Text) = 0 Then
+        If Facture.FactContenu.Ligne4.T = 0 Then
             TT4.Text = ""
         End If
 
         TT5.Text = FormatCurrency(Facture.FactContenu.Ligne5.T, 2)
-        If Val(TT5.Text) = 0 Then
+        If Facture.FactContenu.Ligne5.T = 0 Then
             TT5.Text = ""
         End If
 
         TT6.Text = FormatCurrency(Facture.FactContenu.Ligne6.T, 2)
-        If Val(TT6.Text) = 0 Then
+        If Facture.FactContenu.Ligne6.T = 0 Then
             TT6.Text = ""
         End If
 
         TT7.Text = FormatCurrency(Facture.FactContenu.Ligne7.T, 2)
-        If Val(TT7.Text) = 0 Then
+        If Facture.FactContenu.Ligne7.T = 0 Then
             TT7.Text = ""
         End If
 
         TT8.Text = FormatCurrency(Facture.FactContenu.Ligne8.T, 2)
-        If Val(TT8.Text) = 0 Then
+        If Facture.FactContenu.Ligne8.T = 0 Then
             TT8.Text = ""
         End If
 
         TT9.Text = FormatCurrency(Facture.FactContenu.Ligne9.T, 2)
-        If Val(TT9.Text) = 0 Then
+        If Facture.FactContenu.Ligne9.T = 0 Then
             TT9.Text = ""
         End If
 
         TT10.Text = FormatCurrency(Facture.FactContenu.Ligne10.T, 2)
-        If Val(TT10.Text) = 0 Then
+        If Facture.FactContenu.Ligne10.T = 0 Then
             TT10.Text = ""
         End If
 
         TT11.Text = FormatCurrency(Facture.FactContenu.Ligne11.T, 2)
-        If Val(TT11.Text) = 0 Then
+        If Facture.FactContenu.Ligne11.T = 0 Then
             TT11.Text = ""
         End If
 
         TT12.Text = FormatCurrency(Facture.FactContenu.Ligne12.T, 2)
-        If Val(TT12.Text) = 0 Then
+        If Facture.FactContenu.Ligne12.T = 0 Then
             TT12.Text = ""
         End If
 
         TT13.Text = FormatCurrency(Facture.FactContenu.Ligne13.T, 2)
-        If Val(TT13.Text) = 0 Then
+        If Facture.FactContenu.Ligne13.T = 0 Then
             TT13.Text = ""
         End If
 
 
         TT14.Text = FormatCurrency(Facture.FactContenu.Ligne14.T, 2)
-        If Val(TT14.Text) = 0 Then
+        If Facture.FactContenu.Ligne14.T = 0 Then
             TT14.Text = ""
         End If
 
         TT15.Text = FormatCurrency(Facture.FactContenu.Ligne15.T, 2)
-        If Val(TT15.Text) = 0 Then
+        If Facture.FactContenu.Ligne15.T = 0 Then
             TT15.Text = ""
         End If
 
         TT16.Text = FormatCurrency(Facture.FactContenu.Ligne16.T, 2)
-        If Val(TT16.Text) = 0 Then
+        If Facture.FactContenu.Ligne16.T = 0 Then
             TT16.Text = ""
         End If
 
         TT17.Text = FormatCurrency(Facture.FactContenu.Ligne17.T, 2)
-        If Val(TT17.Text) = 0 Then
+        If Facture.FactContenu.Ligne17.T = 0 Then
             TT17.Text = ""
         End If
 
         TT18.Text = FormatCurrency(Facture.FactContenu.Ligne18.T, 2)
-        If Val(TT18.Text) = 0 Then
+        If Facture.FactContenu.Ligne18.T = 0 Then
             TT18.Text = ""
         End If
 
         TT19.Text = FormatCurrency(Facture.FactContenu.Ligne19.T, 2)
-        If Val(TT19.Text) = 0 Then
+        If Facture.FactContenu.Ligne19.T = 0 Then
             TT19.Text = ""
         End If
 
         TT20.Text = FormatCurrency(Facture.FactContenu.Ligne20.T, 2)
-        If Val(TT20.Text) = 0 Then
+        If Facture.FactContenu.Ligne20.T = 0 Then
             TT20.Text = ""
         End If
 
         TT21.Text = FormatCurrency(Facture.FactContenu.Ligne21.T, 2)
-        If Val(TT21.Text) = 0 Then
+        If Facture.FactContenu.Ligne21.T = 0 Then
             TT21.Text = ""
         End If
 
         TT22.Text = FormatCurrency(Facture.FactContenu.Ligne22.T, 2)
-        If Val(TT22.Text) = 0 Then
+        If Facture.FactContenu.Ligne22.T = 0 Then
             TT22.Text = ""
         End If
 
         TT23.Text = FormatCurrency(Facture.FactContenu.Ligne23.T, 2)
-        If Val(TT23.Text) = 0 Then
+        If Facture.FactContenu.Ligne23.T = 0 Then
             TT23.Text = ""
         End If
 
         TT24.Text = FormatCurrency(Facture.FactContenu.Ligne24.T, 2)
-        If Val(TT24.Text) = 0 Then
+        If Facture.FactContenu.Ligne24.T = 0 Then
             TT24.Text = ""
         End If
 
         TT25.Text = FormatCurrency(Facture.FactContenu.Ligne25.T, 2)
-        If Val(TT25.Text) = 0 Then
+        If Facture.FactContenu.Ligne25.T = 0 Then
             TT25.Text = ""
         End If
 
         TT26.Text = FormatCurrency(Facture.FactContenu.Ligne26.T, 2)
-        If Val(TT26.Text) = 0 Then
+        If Facture.FactContenu.Ligne26.T = 0 Then
             TT26.Text = ""
         End If
 
         TT27.Text = FormatCurrency(Facture.FactContenu.Ligne27.T, 2)
-        If Val(TT27.Text) = 0 Then
+        If Facture.FactContenu.Ligne27.T = 0 Then
             TT27.Text = ""
         End If
 
         TT28.Text = FormatCurrency(Facture.FactContenu.Ligne28.T, 2)
-        If Val(TT28.Text) = 0 Then
+        If Facture.FactContenu.Ligne28.T = 0 Then
             TT28.Text = ""
         End If
 
         TT29.Text = FormatCurrency(Facture.FactContenu.Ligne29.T, 2)
-        If Val(TT29.Text) = 0 Then
+        If Facture.FactContenu.Ligne29.T = 0 Then
             TT29.Text = ""
         End If
 
         TT30.Text = FormatCurrency(Facture.FactContenu.Ligne30.T, 2)
-        If Val(TT30.Text) = 0 Then
+        If Facture.FactContenu.Ligne30.T = 0 Then
             TT30.Text = ""
         End If
 

@@ -76,9 +76,8 @@ Partial Public Class Factures
         If FileLen("ListeFact.tsf") <> 0 Then
             FileOpen(1, "ListeFact.tsf", OpenMode.Input, OpenAccess.Read)
             Do While Not EOF(1)
-                ' Input reads comma-delimited fields, unlike LineInput in the copy loop above. A
-                ' list line containing a comma therefore appears here as several items.
-                Input(1, LigneL)
+                ' LineInput, as in the copy loop above: one line is one item.
+                LigneL = LineInput(1)
                 ListFacture.Items.Add(LigneL)
             Loop
             FileClose(1)

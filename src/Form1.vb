@@ -254,7 +254,7 @@ Public Class Form1
 
 		Dim TestTestTestTVA As Double
 		Try
-			TestTestTestTVA = CDbl(TextTauxTVA.Text)
+			TestTestTestTVA = CDbl(TextTauxTVA.Text.Replace(".", ","))
 		Catch
 			MsgBox("La valeure introduite est inadéquate pour un taux de TVA.")
 			Exit Sub

@@ -142,20 +142,24 @@ Public Class ModuleDeFacturation
         If Pourcentage > 0 Then
 
             ' The discount is taken off the shared totals in place, so TVA and TTC follow the
-            ' reduced base. Example: 200 HT at 10 % leaves 180; with TVA at 21 that gives 37.80
-            ' TVA and 217.80 total.
+            ' reduced base at the invoice's own rate. Example: 200 HT at 10 % leaves 180; with TVA
+            ' at 21 that gives 37.80 TVA and 217.80 total.
             PourcentageMontant = TotalHTVA / 100 * Pourcentage
             TotalHTVA = TotalHTVA - PourcentageMontant
-            TotalTVA = TotalHTVA / 100 * TVA
+            TotalTVA = TotalHTVA / 100 * Facture.FactDetails.TauxTva
             TotalTVAC = TotalHTVA + TotalTVA
 
         End If
 
 
         ' Checked after the discount, because the deposit and the credit were each compared only
-        ' with the undiscounted total.
+        ' with the undiscounted total. On refusal the shared totals go back to the undiscounted
+        ' ones still held in Facture, so a retry does not discount twice.
         If Acompte + Avoir > TotalTVAC Then
             MsgBox("Le total de l'avoir et de l'accompte ne peut pas dépasser le montant de la facture.", MsgBoxStyle.Critical)
+            TotalHTVA = Facture.FactDetails.HTVA
+            TotalTVA = Facture.FactDetails.TVA
+            TotalTVAC = Facture.FactDetails.Total
             Exit Sub
 
         Else

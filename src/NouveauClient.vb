@@ -186,7 +186,7 @@ Public Class NouveauClient
         Else
             FileOpen(1, "DenomCli.tsf", OpenMode.Input, OpenAccess.Read)
             Do While EOF(1) = False
-                Input(1, sCli)
+                sCli = LineInput(1)
                 Me.ListBoxClient.Items.Add(sCli)
             Loop
             FileClose(1)
@@ -205,6 +205,8 @@ Public Class NouveauClient
         Me.ButtonSupprimer.Enabled = True
 
         sWhatCli = CType(Me.ListBoxClient.SelectedItem, String)
+        ' Clearing the list after a deletion leaves no selection, and no record to read.
+        If sWhatCli = "" Then Exit Sub
         ' The list holds denominations, which also serve as the record file names.
         FileOpen(1, sWhatCli & ".tsn", OpenMode.Input, OpenAccess.Read)
         Me.TextDenomination.Text = LineInput((1))
@@ -324,7 +326,7 @@ Public Class NouveauClient
         Else
             FileOpen(1, "DenomCli.tsf", OpenMode.Input, OpenAccess.Read)
             Do While EOF(1) = False
-                Input(1, sFich)
+                sFich = LineInput(1)
                 Me.ListBoxClient.Items.Add(sFich)
             Loop
             FileClose(1)

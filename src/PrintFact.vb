@@ -672,9 +672,9 @@ Public Class PrintFact
         PrintDocument1.PrintController = New StandardPrintController
         For IndexImpression As Byte = 1 To Variables.NbreDeCopie
             Try
-                ' PrintGraphic is attached here at print time rather than through Handles. Every
-                ' AddHandler call, here and in Button3 and Button4, adds a further subscription to
-                ' PrintDocument1.PrintPage.
+                ' PrintGraphic is attached here at print time rather than through Handles. Here and
+                ' in Button3 and Button4 it is detached first, so the page is drawn once.
+                RemoveHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
                 AddHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
                 ' Print raises PrintPage on this thread before returning. An exception from
                 ' PrintGraphic, such as a missing Coord.tsf, comes out here and is reported in the
@@ -695,7 +695,10 @@ Public Class PrintFact
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
+            RemoveHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
             AddHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
+            ' Closing the preview disposes it, so a new one is made for the next preview.
+            If PrintPreviewDialog1.IsDisposed Then PrintPreviewDialog1 = New PrintPreviewDialog
             PrintPreviewDialog1.Document = PrintDocument1
             ' The preview dialog is modeless; Show returns at once and leaves this form open.
             PrintPreviewDialog1.Show()
@@ -706,6 +709,7 @@ Public Class PrintFact
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Try
+            RemoveHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
             AddHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
             PrintDialog1.Document = PrintDocument1
             ' Once the dialog is confirmed, the printer chosen here is kept in

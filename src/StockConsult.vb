@@ -34,9 +34,8 @@ Public Class StockConsult
         ButtonEnvoyerFact.Enabled = False
         TextBoxQ.Text = "0"
         TextBoxQ.Enabled = False
-        ' FileLen raises an error if Stock.sto is missing; only an existing empty file closes the
-        ' dialog.
-        If (FileLen("Stock.sto") = 0) Then
+        ' A missing or empty Stock.sto closes the dialog.
+        If Dir("Stock.sto") = "" OrElse (FileLen("Stock.sto") = 0) Then
             MsgBox("Le stock ne contient aucune information actuellement.", MsgBoxStyle.Information)
             Me.Close()
         Else

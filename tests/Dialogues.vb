@@ -45,7 +45,7 @@ Public MustInherit Class Dialogues
 
     ''' <summary>A client as NouveauClient's "Enregistrer" writes it, with its index entries.</summary>
     Protected Shared Sub EcrireClient(ByVal Nom As String, ByVal Numero As String)
-        File.WriteAllLines(Nom & ".tsn", {Nom, "Jean Martin", "BE0987654321", "Rue Neuve 12", "4000 Liège", "Belgique", "", "", "", "", "", Numero})
+        File.WriteAllLines(Nom & ".tsn", {Nom, "Jean Martin", "BE0987654321", "Rue Neuve, 12", "4000 Liège", "Belgique", "", "", "", "", "", Numero})
         File.AppendAllLines("NumCli.tsf", {Numero})
         File.AppendAllLines("DenomCli.tsf", {Nom})
         File.WriteAllLines("DerNumCli.tsf", {Numero})

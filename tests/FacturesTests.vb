@@ -48,7 +48,7 @@ Public Class FacturesTests
                  Msg("Facture n° : F2026-001 sauvée."), Dlg(Of PrintFact)(Sub(P) P.Button1.PerformClick()))
         Dim Fac = File.ReadAllLines("F2026-001.fac").Select(Function(L) L.Trim())
         Assert.That(Fac.Count, [Is].EqualTo(206))
-        Assert.That(Fac.Take(18), [Is].EqualTo({"Rue Neuve 12", "4000 Liège - Belgique", FormatDateTime(Today.AddDays(30), DateFormat.ShortDate), FormatDateTime(Today, DateFormat.ShortDate),
+        Assert.That(Fac.Take(18), [Is].EqualTo({"Rue Neuve, 12", "4000 Liège - Belgique", FormatDateTime(Today.AddDays(30), DateFormat.ShortDate), FormatDateTime(Today, DateFormat.ShortDate),
             "Boulangerie Martin", "135", "F2026-001", "", "21", "163,35", "28,35", "BE0987654321", "138,35", "5", "10", "15", "20", "CASH"}))
         Assert.That(Fac.Skip(26).Take(12), [Is].EqualTo({"15-12-26", "Pains", "12,5", "4", "R4", "50", "15-12-26", "Gâteau", "100", "1", "R1", "100"}))
         Assert.That(File.ReadAllLines("ListeFact.tsf"), [Is].EqualTo({"F2026-001"}))
@@ -58,6 +58,11 @@ Public Class FacturesTests
     <Test> Public Sub FactureExistante_AfficherModifierUneLigneSauverPuisSupprimer()
         EcrireCoord()
         EcrireFacture("F2026-001")
+        ' a rate of 6 % kept from before the current 21 %, and a second line of 0,5 x 0,5
+        Dim Lignes = File.ReadAllLines("F2026-001.fac")
+        Lignes(8) = "6"
+        Array.Copy({"15-12-26", "Sel", "0,5", "0,5", "S01", "0,25"}, 0, Lignes, 32, 6)
+        File.WriteAllLines("F2026-001.fac", Lignes)
         Dim F = Demarrer()
         Repondre(AddressOf F.ButtonFacture.PerformClick,
                  Dlg(Of Factures)(Sub(X)
@@ -65,12 +70,14 @@ Public Class FacturesTests
                                       X.Button37.PerformClick()
                                       X.ListFacture.SelectedIndex = 0
                                       Assert.That(X.LabelNumF.Text & " " & X.TRef1.Text & " " & X.Tdes1.Text & " " & X.TQ1.Text, [Is].EqualTo("F2026-001 P01 Pains 4"))
+                                      Assert.That({X.TPu2.Text, X.TQ2.Text, X.TT2.Text}, [Is].EqualTo({FormatCurrency(0.5, 2), "0,5", FormatCurrency(0.25, 2)}))
                                       Cliquer(X.TDate1)
                                       Assert.That(X.TT1.Text, [Is].EqualTo(FormatCurrency(75, 2)))
                                       X.ButtonModifier.PerformClick()
                                       Dim Fac = File.ReadAllLines("F2026-001.fac").Select(Function(L) L.Trim()).ToArray()
-                                      Assert.That(Fac.Skip(26).Take(6), [Is].EqualTo({"15-12-26", "Pains", "12,5", "6", "P01", "75"}))
-                                      Assert.That({Fac(5), Fac(9), Fac(12), Fac(14), Fac(17)}, [Is].EqualTo({"67,5", "81,675", "81,675", "10", "VIREMENT BANCAIRE"}))
+                                      Assert.That(Fac.Skip(26).Take(12), [Is].EqualTo({"15-12-26", "Pains", "12,5", "6", "P01", "75", "15-12-26", "Sel", "0,5", "0,5", "S01", "0,25"}))
+                                      Assert.That({CDbl(Fac(5)), CDbl(Fac(10)), CDbl(Fac(9)), CDbl(Fac(12))}, [Is].EqualTo({67.725, 4.0635, 71.7885, 71.7885}).Within(0.000001))
+                                      Assert.That({Fac(8), Fac(14), Fac(17)}, [Is].EqualTo({"6", "10", "VIREMENT BANCAIRE"}))
                                       Assert.That(File.ReadAllLines("ListeFact.tsf"), [Is].EqualTo({"F2026-001"}))
                                       Actif(X)
                                       X.ButtonSupprimer.PerformClick()
@@ -111,6 +118,10 @@ Public Class FacturesTests
                                        Next
                                        P.PrintPreviewDialog1.Close()
                                        Actif(P)
+                                       P.Button3.PerformClick()
+                                       Assert.That(P.PrintPreviewDialog1.Visible)
+                                       P.PrintPreviewDialog1.Close()
+                                       Actif(P)
                                        P.Button4.PerformClick()
                                        Actif(P)
                                        P.TextCopie.Text = "2"
@@ -139,10 +150,14 @@ Public Class FacturesTests
                                       Cliquer(X.LabelNumFact)
                                       X.ButtonLancer.PerformClick()
                                       Assert.That(X.PanelFact.Visible, [Is].False)
+                                      Cliquer(X.LabelTVAVal)
+                                      Cliquer(X.LabelTVAVal)
+                                      Assert.That(X.LabelTVAVal.Text & " " & TVA, [Is].EqualTo("6 6"))
                                       X.Close()
                                   End Sub),
                  Msg("Le numéro de facture est manquant."), Saisie("a/b"), Msg("Ce numéro a été rejeté par le système de fichier"),
-                 Saisie("F2026-001"), Msg("Ce numéro de facture existe déjà."), Saisie("F2026-002"), Msg("La dénomination du client est manquante."))
+                 Saisie("F2026-001"), Msg("Ce numéro de facture existe déjà."), Saisie("F2026-002"), Msg("La dénomination du client est manquante."),
+                 Saisie("6"), Saisie("six"), Msg("Valeure invalide."))
     End Sub
 
     <Test> Public Sub EditeurDeLigne_RefuseUnNonNombre_AnnulerGardeLaLigne_QuantiteVideLEfface()
@@ -183,6 +198,10 @@ Public Class FacturesTests
         TotalHTVA = 100
         TotalTVA = 21
         TotalTVAC = 121
+        Facture.FactDetails.TauxTva = 21
+        Facture.FactDetails.HTVA = 100
+        Facture.FactDetails.TVA = 21
+        Facture.FactDetails.Total = 121
         Modifier = False
         Dim M As New ModuleDeFacturation
         Repondre(AddressOf M.ShowDialog,
@@ -200,6 +219,7 @@ Public Class FacturesTests
                  Msg("L'avoir ne peut pas dépasser le montant de la facture."), Msg("Avoir invalide."),
                  Msg("Le total de l'avoir et de l'accompte ne peut pas dépasser le montant de la facture."),
                  Msg("Le total de l'avoir et de l'accompte ne peut pas dépasser le montant de la facture."))
+        Assert.That({TotalHTVA, TotalTVA, TotalTVAC}, [Is].EqualTo({100, 21, 121}))
         Assert.That(Directory.GetFiles(".", "*.fac"), [Is].Empty)
     End Sub
 End Class

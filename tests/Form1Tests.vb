@@ -44,6 +44,7 @@ Public Class Form1Tests
         F.TextTauxTVA.Text = "21.5"
         Repondre(AddressOf F.ButtonTester.PerformClick, Msg("Le taux de TVA entré est de 21,5%"))
         Assert.That(F.TextTauxTVA.Text, [Is].EqualTo("21,5"))
+        F.TextTauxTVA.Text = "21.5"
         Repondre(AddressOf F.ButtonSave.PerformClick, Msg("Vos coordonnées ont bien été sauvées"))
         Assert.That(File.ReadAllLines("Coord.tsf"), [Is].EqualTo({"Atelier Dupont", "Rue Haute 5", "1000 Bruxelles", "Belgique", "BE0123456789", "", "", "", "BE71 0961 2345 6769", "21,5"}))
         Assert.That(TVA, [Is].EqualTo(21.5))
