@@ -697,8 +697,10 @@ Public Class PrintFact
         Try
             RemoveHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
             AddHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
-            ' Closing the preview disposes it, so a new one is made for the next preview.
+            ' Closing the preview disposes it, so a new one is made for the next preview; the
+            ' standard controller lets the new one put its own on the document (Mono).
             If PrintPreviewDialog1.IsDisposed Then PrintPreviewDialog1 = New PrintPreviewDialog
+            PrintDocument1.PrintController = New StandardPrintController
             PrintPreviewDialog1.Document = PrintDocument1
             ' The preview dialog is modeless; Show returns at once and leaves this form open.
             PrintPreviewDialog1.Show()

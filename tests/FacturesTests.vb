@@ -110,18 +110,18 @@ Public Class FacturesTests
                                       X.ButtonPrint.PerformClick()
                                   End Sub),
                  Dlg(Of PrintFact)(Sub(P)
-                                       P.Button3.PerformClick()
-                                       Assert.That(P.PrintPreviewDialog1.Visible)
-                                       For Attente = 1 To 50 ' the preview draws its page
-                                           Application.DoEvents()
-                                           Threading.Thread.Sleep(20)
+                                       For Apercu = 1 To 2
+                                           P.Button3.PerformClick()
+                                           Assert.That(P.PrintPreviewDialog1.Visible)
+                                           For Attente = 1 To 50 ' the preview draws its page
+                                               Application.DoEvents()
+                                               Threading.Thread.Sleep(20)
+                                           Next
+                                           Dim Pages = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                           Assert.That(Pages.GetValue(P.PrintPreviewDialog1.Controls.OfType(Of PrintPreviewControl)().Single()), Has.Length.EqualTo(1))
+                                           P.PrintPreviewDialog1.Close()
+                                           Actif(P)
                                        Next
-                                       P.PrintPreviewDialog1.Close()
-                                       Actif(P)
-                                       P.Button3.PerformClick()
-                                       Assert.That(P.PrintPreviewDialog1.Visible)
-                                       P.PrintPreviewDialog1.Close()
-                                       Actif(P)
                                        P.Button4.PerformClick()
                                        Actif(P)
                                        P.TextCopie.Text = "2"
