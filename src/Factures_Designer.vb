@@ -1,4 +1,0 @@
-Partial Class Factures
-    Inherits System.Windows.Forms.Form
-
-End Class
