@@ -5,10 +5,6 @@ Imports System.Data.OleDb
 Partial Public Class Factures
     Inherits System.Windows.Forms.Form
 
-
-#Region " Code généré par le Concepteur Windows Form "
-
-
     Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Try
             ' Resolved against the current working directory, not necessarily the executable's
@@ -19,7 +15,5 @@ Partial Public Class Factures
             MsgBox("Fichier d'aide introuvable.", MsgBoxStyle.Critical)
         End Try
     End Sub
-
-#End Region
 
 End Class

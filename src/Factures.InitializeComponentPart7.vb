@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 Imports VB = Microsoft.VisualBasic
-Imports Fact.BE.CPublic
 Partial Public Class Factures
 	Inherits System.Windows.Forms.Form
 #Region "Code généré par le Concepteur Windows Form "

@@ -1,14 +1,7 @@
-Imports Fact.DA
-Imports Fact.VariableRecord
 Imports Microsoft.Win32
 
 Partial Public Class Factures
     Inherits System.Windows.Forms.Form
-
-#Region " Code généré par le Concepteur Windows Form "
-
-
-#End Region
 
     Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 

@@ -2,9 +2,7 @@
 
 Imports System.Data.SqlClient
 Imports System.Security.Cryptography
-Imports Fact.BE.Gestion.Utils
 Imports Microsoft.Win32
-Imports Fact.BE.CrystalReport.EtatsReports
 Imports System.Drawing.Printing
 
 #End Region
