@@ -27,7 +27,7 @@ Partial Public Class Factures
     ''' Deletes the invoice named by FactName after a Yes/No confirmation. It rewrites the list file
     ''' without that name, removes the invoice file, reloads the list box and clears the screen.
     ''' </summary>
-    Private Sub Button40_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonSupprimer.Click
+    Private Sub ButtonSupprimer_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonSupprimer.Click
         Dim Reponse As Integer
         Dim LigneL As String
 

@@ -19,8 +19,8 @@ Partial Public Class Factures
         Rep = MsgBox("Désirez-vous ajouter une remarque sur la facture ?", MsgBoxStyle.YesNo)
         VariableRecord.Facture.FactDetails.Remarques = "."
 
-        ' 6 is the Yes result of MsgBox; any other answer leaves "." as the remark.
-        If Rep = 6 Then
+        ' Any answer other than Yes leaves "." as the remark.
+        If Rep = MsgBoxResult.Yes Then
             VariableRecord.Facture.FactDetails.Remarques = ""
             Rmq.ShowDialog()
         End If

@@ -252,9 +252,9 @@ Public Class Form1
 			Exit Sub
 		End If
 
-		Dim TestTestTestTVA As Double
+		Dim TauxTVA As Double
 		Try
-			TestTestTestTVA = CDbl(TextTauxTVA.Text.Replace(".", ","))
+			TauxTVA = CDbl(TextTauxTVA.Text.Replace(".", ","))
 		Catch
 			MsgBox("La valeure introduite est inadéquate pour un taux de TVA.")
 			Exit Sub
@@ -278,7 +278,7 @@ Public Class Form1
 		PrintLine(1, TextCB.Text)
 		PrintLine(1, TextTauxTVA.Text)
 		FileClose(1)
-		TVA = CDbl(TestTestTestTVA)
+		TVA = TauxTVA
 		MsgBox("Vos coordonnées ont bien été sauvées, vous pouvez y accéder pour les modifier à tout moment.")
 
 

@@ -1,7 +1,5 @@
 Public Class ModuleDeFacturation
 
-    <VBFixedString(15)> Private ligne As String
-
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
     End Sub
@@ -166,9 +164,6 @@ Public Class ModuleDeFacturation
             ' Example: a 217.80 total with a 50 deposit and a 20 credit leaves 147.80 to pay.
             TotalAPayer = TotalTVAC - Acompte - Avoir
 
-            ligne = Facture.FactDetails.Remarques
-
-            Facture.FactDetails.Remarques = ligne
             Facture.FactDetails.Accompte = Acompte
             Facture.FactDetails.Avoir = Avoir
             Facture.FactDetails.Pourcentage = Pourcentage
